@@ -237,7 +237,7 @@ Public Class Operations
     ''' <summary>The bill's lines for the fiscal receipt; "" when it has none.</summary>
     Public Function IMPRIMABF_TOATE_NP_COD(ByVal LNP_COD As Integer, ByVal LBLOCAL As Boolean) As String
         Dim t = Table("bonfiscal", "np_cod:int,descriere:str,cantitate:dbl,pret_a:dbl,ptva:str,masu_id:str,grps_id:str",
-            "SELECT a.np_cod, a.descriere, a.cantitate, a.pret_v, printf('%.2f', p.ptva), p.masu_id, p.grps_id " &
+            "SELECT a.np_cod, a.descriere, a.cantitate, a.pret_v, p.ptva, p.masu_id, p.grps_id " &
             "FROM acomenzi a JOIN produse p ON p.msto_cod = a.msto_cod WHERE a.np_cod = @np ORDER BY a.acome_cod", "@np", LNP_COD)
         Return If(t.Rows.Count = 0, "", Xml(t))
     End Function

@@ -13,9 +13,9 @@ CREATE TABLE zone (zona_cod INTEGER PRIMARY KEY, zona_name TEXT NOT NULL, uhr_co
 CREATE TABLE mese (masa_cod INTEGER PRIMARY KEY, masa_name TEXT NOT NULL, zona_cod INTEGER NOT NULL REFERENCES zone);
 CREATE TABLE chelneri (ch_cod INTEGER PRIMARY KEY, ch_id TEXT NOT NULL, ch_name TEXT NOT NULL, ch_pin TEXT NOT NULL,
     ch_super INTEGER NOT NULL DEFAULT 0, uhr_cod INTEGER NOT NULL REFERENCES unitati);
--- products sold: price with VAT, VAT percent, unit, receipt group
+-- products sold: price with VAT, VAT percent as text ('19.00'), unit, receipt group
 CREATE TABLE produse (msto_cod INTEGER PRIMARY KEY, descriere TEXT NOT NULL, pret_a DOUBLE NOT NULL,
-    ptva DOUBLE NOT NULL, masu_id TEXT NOT NULL, grps_id TEXT NOT NULL);
+    ptva TEXT NOT NULL, masu_id TEXT NOT NULL, grps_id TEXT NOT NULL);
 -- menu trees: a root (parent_cod 0) per tree_id; msto_cod 0 on categories; value NULL takes the product's name
 CREATE TABLE mstocat (cod INTEGER PRIMARY KEY, tree_id TEXT NOT NULL, parent_cod INTEGER NOT NULL,
     value TEXT, msto_cod INTEGER NOT NULL DEFAULT 0, ord INTEGER NOT NULL DEFAULT 0);
@@ -58,40 +58,40 @@ INSERT INTO chelneri VALUES (1, 'Ion', 'Ion Popescu', '1111', 0, 1), (2, 'Maria'
  (3, 'Sef', 'Vasile Sef de sala', '9999', 1, 1), (4, 'Dan', 'Dan Georgescu', '3333', 0, 2);
 
 INSERT INTO produse VALUES
- (1001, 'Ciorba de burta', 14.5, 9, 'BUC', 'BUCATARIE'),
- (1002, 'Ciorba de perisoare', 13, 9, 'BUC', 'BUCATARIE'),
- (1003, 'Sarmale cu mamaliga', 22, 9, 'BUC', 'BUCATARIE'),
- (1004, 'Friptura de porc cu cartofi', 25, 9, 'BUC', 'BUCATARIE'),
- (1005, 'Platou traditional romanesc cu mititei si cartofi prajiti', 45, 9, 'BUC', 'GRATAR'),
- (1006, 'Mici', 3.5, 9, 'BUC', 'GRATAR'),
- (1007, 'Pastrav la gratar', 60, 9, 'KG', 'GRATAR'),
- (1008, 'Ceafa de porc la gratar', 28, 9, 'BUC', 'GRATAR'),
- (1101, 'Apa plata 0.5l', 6, 9, 'BUC', 'BAR'),
- (1102, 'Apa minerala 0.5l', 6, 9, 'BUC', 'BAR'),
- (1103, 'Coca-Cola 0.33l', 8, 19, 'BUC', 'BAR'),
- (1104, 'Fanta 0.33l', 8, 19, 'BUC', 'BAR'),
- (1105, 'Sprite 0.33l', 8, 19, 'BUC', 'BAR'),
- (1106, 'Suc de portocale', 10, 19, 'BUC', 'BAR'),
- (1107, 'Limonada', 12, 9, 'BUC', 'BAR'),
- (1108, 'Cafea espresso', 7, 9, 'BUC', 'BAR'),
- (1109, 'Cafea cu lapte', 9, 9, 'BUC', 'BAR'),
- (1110, 'Ceai', 6, 9, 'BUC', 'BAR'),
- (1111, 'Bere Ursus 0.5l', 10, 19, 'BUC', 'BAR'),
- (1112, 'Bere Timisoreana 0.5l', 10, 19, 'BUC', 'BAR'),
- (1113, 'Vin rosu la pahar', 15, 19, 'BUC', 'BAR'),
- (1114, 'Vin alb la pahar', 15, 19, 'BUC', 'BAR'),
- (1201, 'Papanasi cu smantana', 18, 9, 'BUC', 'PATISERIE'),
- (1202, 'Clatite cu dulceata', 14, 9, 'BUC', 'PATISERIE'),
- (1301, 'Paine de casa', 2.5, 5, 'BUC', 'BRUTARIE'),
- (1401, 'Salata de vinete', 12, 9, 'BUC', 'BUCATARIE'),
- (1402, 'Bruschete', 11, 9, 'BUC', 'BUCATARIE'),
- (1403, 'Cartofi prajiti', 9, 9, 'BUC', 'BUCATARIE'),
- (1404, 'Pizza Margherita', 24, 9, 'BUC', 'BUCATARIE'),
- (1405, 'Paste carbonara', 26, 9, 'BUC', 'BUCATARIE'),
- (1406, 'Omleta', 10, 9, 'BUC', 'BUCATARIE'),
- (1407, 'Mamaliguta cu branza', 15, 9, 'BUC', 'BUCATARIE'),
- (1408, 'Inghetata', 9, 9, 'BUC', 'PATISERIE'),
- (1409, 'Tuica', 8, 19, 'BUC', 'BAR');
+ (1001, 'Ciorba de burta', 14.5, '9.00', 'BUC', 'BUCATARIE'),
+ (1002, 'Ciorba de perisoare', 13, '9.00', 'BUC', 'BUCATARIE'),
+ (1003, 'Sarmale cu mamaliga', 22, '9.00', 'BUC', 'BUCATARIE'),
+ (1004, 'Friptura de porc cu cartofi', 25, '9.00', 'BUC', 'BUCATARIE'),
+ (1005, 'Platou traditional romanesc cu mititei si cartofi prajiti', 45, '9.00', 'BUC', 'GRATAR'),
+ (1006, 'Mici', 3.5, '9.00', 'BUC', 'GRATAR'),
+ (1007, 'Pastrav la gratar', 60, '9.00', 'KG', 'GRATAR'),
+ (1008, 'Ceafa de porc la gratar', 28, '9.00', 'BUC', 'GRATAR'),
+ (1101, 'Apa plata 0.5l', 6, '9.00', 'BUC', 'BAR'),
+ (1102, 'Apa minerala 0.5l', 6, '9.00', 'BUC', 'BAR'),
+ (1103, 'Coca-Cola 0.33l', 8, '19.00', 'BUC', 'BAR'),
+ (1104, 'Fanta 0.33l', 8, '19.00', 'BUC', 'BAR'),
+ (1105, 'Sprite 0.33l', 8, '19.00', 'BUC', 'BAR'),
+ (1106, 'Suc de portocale', 10, '19.00', 'BUC', 'BAR'),
+ (1107, 'Limonada', 12, '9.00', 'BUC', 'BAR'),
+ (1108, 'Cafea espresso', 7, '9.00', 'BUC', 'BAR'),
+ (1109, 'Cafea cu lapte', 9, '9.00', 'BUC', 'BAR'),
+ (1110, 'Ceai', 6, '9.00', 'BUC', 'BAR'),
+ (1111, 'Bere Ursus 0.5l', 10, '19.00', 'BUC', 'BAR'),
+ (1112, 'Bere Timisoreana 0.5l', 10, '19.00', 'BUC', 'BAR'),
+ (1113, 'Vin rosu la pahar', 15, '19.00', 'BUC', 'BAR'),
+ (1114, 'Vin alb la pahar', 15, '19.00', 'BUC', 'BAR'),
+ (1201, 'Papanasi cu smantana', 18, '9.00', 'BUC', 'PATISERIE'),
+ (1202, 'Clatite cu dulceata', 14, '9.00', 'BUC', 'PATISERIE'),
+ (1301, 'Paine de casa', 2.5, '5.00', 'BUC', 'BRUTARIE'),
+ (1401, 'Salata de vinete', 12, '9.00', 'BUC', 'BUCATARIE'),
+ (1402, 'Bruschete', 11, '9.00', 'BUC', 'BUCATARIE'),
+ (1403, 'Cartofi prajiti', 9, '9.00', 'BUC', 'BUCATARIE'),
+ (1404, 'Pizza Margherita', 24, '9.00', 'BUC', 'BUCATARIE'),
+ (1405, 'Paste carbonara', 26, '9.00', 'BUC', 'BUCATARIE'),
+ (1406, 'Omleta', 10, '9.00', 'BUC', 'BUCATARIE'),
+ (1407, 'Mamaliguta cu branza', 15, '9.00', 'BUC', 'BUCATARIE'),
+ (1408, 'Inghetata', 9, '9.00', 'BUC', 'PATISERIE'),
+ (1409, 'Tuica', 8, '19.00', 'BUC', 'BAR');
 
 -- tree MENIU: root 1; top level (fourteen entries, for its pages) Mancare (2), Bauturi (3, fourteen
 -- entries), Deserturi (4), 'Specialitatile casei la gratar' (5), the product Paine de casa (6) and

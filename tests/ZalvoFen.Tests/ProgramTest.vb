@@ -1,0 +1,45 @@
+''' <summary>
+''' A test of the program against a fresh server stand-in: the program started as its Sub Main
+''' starts it (settings, waiters, menu tree, forms), with the shared state of a new start.
+''' </summary>
+Public MustInherit Class ProgramTest
+    Implements IDisposable
+
+    Friend ReadOnly server As New Server
+
+    Protected Sub New()
+        lbSuperChelner = False
+        Pintest = ""
+        _Pintest = ""
+        TempPersoana = ""
+        TempSelectedZona = 0
+        i_Voucher_cod = -1
+        Assert.True(Porneste())
+    End Sub
+
+    ''' <summary>Lines sent to the server as the order screen sends them: "guest,msto_cod,quantity,price" each.</summary>
+    Friend Sub SendLines(ByVal chelner As Integer, ByVal zona As Integer, ByVal masa As Integer, ByVal ParamArray lines() As String)
+        Dim cparam As String = ""
+        For i As Integer = 0 To lines.Length - 1
+            cparam &= String.Format("-1,{0},{1},{2},{3},{4},", -(i + 1), zona, masa, chelner, lines(i)) & ","
+        Next
+        Dim empty As New DataTable("aacomenzi")
+        empty.Columns.Add("acome_cod", GetType(Integer))
+        Dim writer As New StringWriter
+        empty.WriteXml(writer, XmlWriteMode.WriteSchema)
+        soapdata.TRIMITECOMENZINEPROCESATE(cparam, writer.ToString())
+    End Sub
+
+    Friend Shared Function Table(ByVal xml As String) As DataTable
+        Return CitesteXml(xml).Tables(0)
+    End Function
+
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+        Application.DoEvents()
+        server.Dispose()
+    End Sub
+
+End Class

@@ -9,4 +9,4 @@ mono stubs/RestaurantServer/bin/Debug/net48/RestaurantServer.exe 8731 "$db" > /d
 server=$!
 trap 'kill $server' EXIT
 sleep 2
-MONO_IOMAP=all mono src/bin/Debug/net48/ZalvoFen.exe
+mono src/bin/Debug/net48/ZalvoFen.exe

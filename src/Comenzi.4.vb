@@ -416,7 +416,7 @@ Partial Public Class Comenzi
                 Else
                     NRW("cantitate") = Val(txtCantitate.Text)
                 End If
-                NRW("pret_v") = selPret
+                NRW("pret_v") = NRW("cantitate") * selPret
                 NRW("msto_cod") = PILpr
 
                 DSMasaGrupata.Tables(0).Rows.Add(NRW)

@@ -20,6 +20,7 @@ Partial Class Login
         Me.PIN = New System.Windows.Forms.TextBox
         Me.Pinbox = New System.Windows.Forms.TextBox
         Me.OK = New System.Windows.Forms.Button
+        Me.btnNote = New System.Windows.Forms.Button
         Me._1 = New System.Windows.Forms.Button
         Me._2 = New System.Windows.Forms.Button
         Me._3 = New System.Windows.Forms.Button
@@ -52,6 +53,13 @@ Partial Class Login
         Me.OK.TabIndex = 2
         Me.OK.Text = "OK"
         Me.OK.UseVisualStyleBackColor = True
+        Me.btnNote.Font = New System.Drawing.Font("Times New Roman", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnNote.Location = New System.Drawing.Point(24, 272)
+        Me.btnNote.Name = "btnNote"
+        Me.btnNote.Size = New System.Drawing.Size(238, 40)
+        Me.btnNote.TabIndex = 14
+        Me.btnNote.Text = "Note de plata"
+        Me.btnNote.UseVisualStyleBackColor = True
         Me._1.Font = New System.Drawing.Font("Times New Roman", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._1.Location = New System.Drawing.Point(24, 72)
         Me._1.Name = "_1"
@@ -136,6 +144,7 @@ Partial Class Login
         Me.Controls.Add(Me.PIN)
         Me.Controls.Add(Me.Pinbox)
         Me.Controls.Add(Me.OK)
+        Me.Controls.Add(Me.btnNote)
         Me.Controls.Add(Me._1)
         Me.Controls.Add(Me._2)
         Me.Controls.Add(Me._3)
@@ -156,6 +165,7 @@ Partial Class Login
     Friend WithEvents PIN As System.Windows.Forms.TextBox
     Friend WithEvents Pinbox As System.Windows.Forms.TextBox
     Friend WithEvents OK As System.Windows.Forms.Button
+    Friend WithEvents btnNote As System.Windows.Forms.Button
     Friend WithEvents _1 As System.Windows.Forms.Button
     Friend WithEvents _2 As System.Windows.Forms.Button
     Friend WithEvents _3 As System.Windows.Forms.Button

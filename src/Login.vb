@@ -16,23 +16,36 @@ Public Class Login
     End Sub
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
-        Intra(Pintest)
+        If Intra(Pintest) Then SelectFRM.ShowDialog()
+        Curata()
+    End Sub
+
+    ''' <summary>The bills screen, after a valid PIN as for the tables.</summary>
+    Private Sub btnNote_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNote.Click
+        If Intra(Pintest) Then
+            Dim note As New Npstatus
+            note.ShowDialog()
+            note.Dispose()
+        End If
+        Curata()
     End Sub
 
     ''' <summary>A card reader types the PIN into Pinbox and ends it with Enter.</summary>
     Private Sub Pinbox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Pinbox.KeyPress
         If e.KeyChar = ChrW(Keys.Enter) Then
             e.Handled = True
-            Intra(Pinbox.Text)
+            If Intra(Pinbox.Text) Then SelectFRM.ShowDialog()
+            Curata()
         End If
     End Sub
 
-    Private Sub Intra(ByVal cPin As String)
-        If LoginOut.changeUser(cPin) Then
-            SelectFRM.ShowDialog()
-        Else
-            MsgBox("Utilizator inexistent !!! ", MsgBoxStyle.Exclamation, " Login ... ")
-        End If
+    Private Function Intra(ByVal cPin As String) As Boolean
+        If LoginOut.changeUser(cPin) Then Return True
+        MsgBox("Utilizator inexistent !!! ", MsgBoxStyle.Exclamation, " Login ... ")
+        Return False
+    End Function
+
+    Private Sub Curata()
         Pintest = ""
         PIN.Text = ""
         Pinbox.Text = ""

@@ -10,20 +10,6 @@ Public Class PrintTests
         SelectedMasa = 11
     End Sub
 
-    Private Function InDialog(ByVal ParamArray taps() As Func(Of FrmImprimare, Button)) As List(Of String)
-        Dim ui As New Ui
-        ui.On(Of FrmImprimare)(Sub(f)
-                                   For Each tap As Func(Of FrmImprimare, Button) In taps
-                                       tap(f).PerformClick()
-                                   Next
-                                   f.btnInchide.PerformClick()
-                               End Sub)
-        Return ui.Run(Sub()
-                          PrintFRM.Set_VC_Buttons()
-                          PrintFRM.ShowDialog()
-                      End Sub)
-    End Function
-
     <Fact>
     Public Sub BillOfTheTableTakesItsLines()
         SendLines(1, 1, 11, "1,1103,2,8", "2,1001,1,14.5")

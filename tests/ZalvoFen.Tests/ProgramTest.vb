@@ -1,3 +1,5 @@
+Imports imprimare
+
 ''' <summary>
 ''' A test of the program against a fresh server stand-in: the program started as its Sub Main
 ''' starts it (settings, waiters, menu tree, forms), with the shared state of a new start.
@@ -29,6 +31,21 @@ Public MustInherit Class ProgramTest
         empty.WriteXml(writer, XmlWriteMode.WriteSchema)
         soapdata.TRIMITECOMENZINEPROCESATE(cparam, writer.ToString())
     End Sub
+
+    ''' <summary>The print dialog, shown as the order screen shows it, with these buttons tapped.</summary>
+    Friend Function InDialog(ByVal ParamArray taps() As Func(Of FrmImprimare, Button)) As List(Of String)
+        Dim ui As New Ui
+        ui.On(Of FrmImprimare)(Sub(f)
+                                   For Each tap As Func(Of FrmImprimare, Button) In taps
+                                       tap(f).PerformClick()
+                                   Next
+                                   f.btnInchide.PerformClick()
+                               End Sub)
+        Return ui.Run(Sub()
+                          PrintFRM.Set_VC_Buttons()
+                          PrintFRM.ShowDialog()
+                      End Sub)
+    End Function
 
     Friend Shared Function Table(ByVal xml As String) As DataTable
         Return CitesteXml(xml).Tables(0)

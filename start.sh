@@ -9,4 +9,5 @@ mono stubs/RestaurantServer/bin/Debug/net48/RestaurantServer.exe 8731 "$db" > /d
 server=$!
 trap 'kill $server' EXIT
 sleep 2
-mono src/bin/Debug/net48/ZalvoFen.exe
+# The screens are laid out for Microsoft Sans Serif; fonts.conf gives Mono a font of its metrics.
+FONTCONFIG_FILE="$PWD/fonts.conf" mono src/bin/Debug/net48/ZalvoFen.exe

@@ -22,8 +22,8 @@ Namespace Global.imprimare
             End If
         End Sub
 
-        Private Sub FrmImprimare_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-            If npcod = 0 Then lblNota.Text = SelectedZonaName & " / " & SelectedMasaName
+        Private Sub FrmImprimare_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+            If Me.Visible And npcod = 0 Then lblNota.Text = SelectedZonaName & " / " & SelectedMasaName
         End Sub
 
         Private Sub btnNota_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNota.Click

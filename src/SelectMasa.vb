@@ -67,6 +67,7 @@ Public Class SelectMasa
         ComenziFRM = New Comenzi
         ComenziFRM.ReposOrederStatusFrm()
         ComenziFRM.ShowDialog()
+        ComenziFRM.Dispose()
         ' Logging out of the order screen (CloseForm) also closes the tables; Mono ignores that
         ' Close while the order screen is modal over this form, so it is repeated here.
         If SelectedChelner = 0 Then Me.Close()

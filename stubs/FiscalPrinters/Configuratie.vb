@@ -12,6 +12,13 @@ Namespace FiscalPrinters
         Public Niveluri As New Dictionary(Of Integer, Double)
         Public FisierBonuri As String = Nothing
 
+        ''' <summary>Read from a file: only a configuration file names the receipts file.</summary>
+        Public ReadOnly Property Configurata As Boolean
+            Get
+                Return FisierBonuri IsNot Nothing
+            End Get
+        End Property
+
         ''' <summary>Reads the file; Nothing with the reason in eroare when it can't.</summary>
         Public Shared Function Citeste(ByVal cfile As String, ByRef eroare As String) As Configuratie
             Dim c As New Configuratie

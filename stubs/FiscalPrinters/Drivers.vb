@@ -20,7 +20,6 @@ Namespace sgonline
         Implements DRVBFONLINE
 
         Private cfg As New Configuratie
-        Private configurat As Boolean = False
 
         Public ReadOnly Property ROTUNJIRE As Integer Implements DRVBFONLINE.ROTUNJIRE
             Get
@@ -49,12 +48,11 @@ Namespace sgonline
             Dim citita As Configuratie = Configuratie.Citeste(cfile, CERRORMESSAGE)
             If citita Is Nothing Then Return -1
             cfg = citita
-            configurat = True
             Return 0
         End Function
 
         Public Function IMPRIMABON() As Integer Implements DRVBFONLINE.IMPRIMABON
-            If Not configurat Then
+            If Not cfg.Configurata Then
                 CERRORMESSAGE = "Imprimanta BFONLINE neconfigurata"
                 Return -1
             End If
@@ -84,7 +82,6 @@ Namespace sgelcomm
         Implements DRVELMM
 
         Private cfg As New Configuratie
-        Private configurat As Boolean = False
         Private eroare As String
 
         Public ReadOnly Property ROTUNJIRE As Integer Implements DRVELMM.ROTUNJIRE
@@ -114,12 +111,11 @@ Namespace sgelcomm
             Dim citita As Configuratie = Configuratie.Citeste(cfile, eroare)
             If citita Is Nothing Then Return -1
             cfg = citita
-            configurat = True
             Return 0
         End Function
 
         Public Function IMPRIMABON() As Integer Implements DRVELMM.IMPRIMABON
-            If Not configurat Then Return -1
+            If Not cfg.Configurata Then Return -1
             If cfg.Imprima(CSALECOMMANDS, "--- ABORCODES ---" & Environment.NewLine, ABORCODES) Is Nothing Then Return 0
             Return -1
         End Function
@@ -135,7 +131,6 @@ Namespace sgfprwin
 
     Public Class DRVFP
         Private cfg As New Configuratie
-        Private configurat As Boolean = False
 
         Public ReadOnly Property ROTUNJIRE As Integer
             Get
@@ -164,12 +159,11 @@ Namespace sgfprwin
             Dim citita As Configuratie = Configuratie.Citeste(cfile, CERRORMESSAGE)
             If citita Is Nothing Then Return -1
             cfg = citita
-            configurat = True
             Return 0
         End Function
 
         Public Function IMPRIMABON() As Integer
-            If Not configurat Then
+            If Not cfg.Configurata Then
                 CERRORMESSAGE = "Imprimanta FPRWIN neconfigurata"
                 Return -1
             End If

@@ -26,12 +26,6 @@ Public Class ComenziTests
         Return f.actComanda.Items.Cast(Of ListViewItem)().Select(Function(i) String.Join("|", i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Take(4).Select(Function(s) s.Text))).ToArray()
     End Function
 
-    Private Shared Sub Keys(ByVal f As Comenzi, ByVal typed As String)
-        For Each c As Char In typed
-            f.Controls.OfType(Of Button)().First(Function(b) b.Text = c.ToString).PerformClick()
-        Next
-    End Sub
-
     Private Shared Sub SelectLine(ByVal f As Comenzi, ByVal index As Integer)
         f.actComanda.SelectedIndices.Clear()
         f.actComanda.Items(index).Selected = True
@@ -134,13 +128,6 @@ Public Class ComenziTests
         Assert.Equal(New String() {"1|Paine de casa|2|5", "2|Mici|1|3.5"}, Listed(f).Select(Function(s) s.Replace(",", ".")).ToArray())
     End Sub
 
-    Private Shared Function Supervisor(ByVal code As String) As Action(Of INPUT)
-        Return Sub(i)
-                   i.CodClient.Text = code
-                   i.OK.PerformClick()
-               End Sub
-    End Function
-
     <Fact>
     Public Sub UnsentLineIsDeletedHereAndASentOneOnTheServerWithTheSupervisor()
         SendLines(1, 1, 11, "1,1006,2,3.5")
@@ -153,12 +140,12 @@ Public Class ComenziTests
         Assert.Equal(New String() {"1|Mici|2|7"}, Listed(f))
 
         SelectLine(f, 0)
-        Dim refused As List(Of String) = New Ui().Reply("Yes").On(Supervisor("1111")).Run(Sub() Ui.Tap(f.deleteBtn))
+        Dim refused As List(Of String) = New Ui().Reply("Yes").On(Code("1111")).Run(Sub() Ui.Tap(f.deleteBtn))
         Assert.Contains("Cod supervizor incorect", refused(1))
         Assert.Equal(New String() {"1|1006|2|3.5|"}, OnServer())
 
         SelectLine(f, 0)
-        Call New Ui().Reply("Yes").On(Supervisor("9999")).Run(Sub() Ui.Tap(f.deleteBtn))
+        Call New Ui().Reply("Yes").On(Code("9999")).Run(Sub() Ui.Tap(f.deleteBtn))
         Assert.Empty(OnServer())
         Assert.False(f.actComanda.Visible)
     End Sub
@@ -175,7 +162,7 @@ Public Class ComenziTests
         f.minus.PerformClick()
         Assert.Equal("1", f.txtCantitate.Text)
 
-        Assert.Empty(New Ui().On(Supervisor("9999")).Run(Sub() f.OK.PerformClick()))
+        Assert.Empty(New Ui().On(Code("9999")).Run(Sub() f.OK.PerformClick()))
         Assert.Equal(New String() {"1|Mici|1|3.5"}, Listed(f).Select(Function(x) x.Replace(",", ".")).ToArray())
         Assert.Empty(OnServer())
 

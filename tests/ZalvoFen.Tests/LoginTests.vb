@@ -2,12 +2,6 @@
 Public Class LoginTests
     Inherits ProgramTest
 
-    Private Sub TypePin(ByVal pin As String)
-        For Each c As Char In pin
-            LoginFRM.Controls.OfType(Of Button)().First(Function(b) b.Text = c.ToString).PerformClick()
-        Next
-    End Sub
-
     <Fact>
     Public Sub PinOpensTheTablesAndAnUnknownPinIsRefused()
         Dim tables As Integer = 0
@@ -23,7 +17,7 @@ Public Class LoginTests
                              End Sub)
         Dim messages As List(Of String) = ui.Run(
             Sub()
-                TypePin("1111")
+                Keys(LoginFRM, "1111")
                 Assert.Equal("1111", LoginFRM.PIN.Text)
                 LoginFRM.OK.PerformClick()
                 Assert.Equal(1, SelectedChelner)
@@ -33,7 +27,7 @@ Public Class LoginTests
                 Ui.Call_(LoginFRM, "Pinbox_KeyPress", LoginFRM.Pinbox, New KeyPressEventArgs(ChrW(13)))
                 Assert.Equal(2, SelectedChelner)
 
-                TypePin("5555")
+                Keys(LoginFRM, "5555")
                 LoginFRM.OK.PerformClick()
             End Sub)
 

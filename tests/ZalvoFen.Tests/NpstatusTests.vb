@@ -30,9 +30,7 @@ Public Class NpstatusTests
         LoginFRM.Show()
 
         Assert.Empty(ui.Run(Sub()
-                                For i As Integer = 1 To 4
-                                    LoginFRM.Controls.OfType(Of Button)().First(Function(b) b.Text = "2").PerformClick()
-                                Next
+                                Keys(LoginFRM, "2222")
                                 LoginFRM.btnNote.PerformClick()
                             End Sub))
 

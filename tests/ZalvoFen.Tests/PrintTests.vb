@@ -40,10 +40,7 @@ Public Class PrintTests
                                    f.btnVoucher.PerformClick()
                                    f.btnInchide.PerformClick()
                                End Sub)
-        ui.On(Of INPUT)(Sub(f)
-                            f.CodClient.Text = card
-                            f.OK.PerformClick()
-                        End Sub)
+        ui.On(Code(card))
         Return ui.Run(Sub()
                           PrintFRM.Set_VC_Buttons()
                           PrintFRM.ShowDialog()

@@ -47,6 +47,21 @@ Public MustInherit Class ProgramTest
                       End Sub)
     End Function
 
+    ''' <summary>Taps the keypad keys of a form (the login's, the order screen's), one per character.</summary>
+    Friend Shared Sub Keys(ByVal f As Form, ByVal typed As String)
+        For Each c As Char In typed
+            f.Controls.OfType(Of Button)().First(Function(b) b.Text = c.ToString).PerformClick()
+        Next
+    End Sub
+
+    ''' <summary>The INPUT dialog answered with a code: a supervisor's, a voucher card's.</summary>
+    Friend Shared Function Code(ByVal typed As String) As Action(Of INPUT)
+        Return Sub(i)
+                   i.CodClient.Text = typed
+                   i.OK.PerformClick()
+               End Sub
+    End Function
+
     Friend Shared Function Table(ByVal xml As String) As DataTable
         Return CitesteXml(xml).Tables(0)
     End Function

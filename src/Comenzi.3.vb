@@ -336,17 +336,6 @@ Partial Public Class Comenzi
         End While
 
 
-        ' Grouped rows for this client and product are removed whether or not they were sent,
-        ' before the server call.
-        t = 0
-        While t < DSMasaGrupata.Tables(0).Rows.Count
-            If Convert.ToInt32(DSMasaGrupata.Tables(0).Rows(t)("nr_client").ToString) = Convert.ToInt32(snr_client) And Convert.ToInt32(DSMasaGrupata.Tables(0).Rows(t)("msto_cod")) = smsto_cod Then
-                DSMasaGrupata.Tables(0).Rows(t).Delete()
-                DSMasaGrupata.Tables(0).AcceptChanges()
-            Else
-                t = t + 1
-            End If
-        End While
         ' Only rows with acome_cod >= 0 can still match at this point.
         Cp = DSMasa.Tables(0).Rows.Count
 
@@ -397,6 +386,7 @@ Partial Public Class Comenzi
                                 t = t + 1
                             End If
                         End While
+                        Sz = ""
                     End If
                     Exit For
                 Catch ex As Web.Services.Protocols.SoapException
@@ -411,6 +401,20 @@ Partial Public Class Comenzi
                 End Try
             Next
 
+        End If
+
+        ' Grouped rows for this client and product are removed once none of its lines is left:
+        ' Sz is emptied when the server has deleted the sent ones, so a line it keeps stays listed.
+        If Sz = "" Then
+            t = 0
+            While t < DSMasaGrupata.Tables(0).Rows.Count
+                If Convert.ToInt32(DSMasaGrupata.Tables(0).Rows(t)("nr_client").ToString) = Convert.ToInt32(snr_client) And Convert.ToInt32(DSMasaGrupata.Tables(0).Rows(t)("msto_cod")) = smsto_cod Then
+                    DSMasaGrupata.Tables(0).Rows(t).Delete()
+                    DSMasaGrupata.Tables(0).AcceptChanges()
+                Else
+                    t = t + 1
+                End If
+            End While
         End If
 
         ' An emptied DSMasa is reloaded from the server. Otherwise the list is redrawn from

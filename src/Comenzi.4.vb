@@ -189,7 +189,7 @@ Partial Public Class Comenzi
                         If Convert.ToInt32(DSMasa.Tables(0).Rows(i)("nr_client")) = PILpe And Convert.ToInt32(DSMasa.Tables(0).Rows(i)("msto_cod")) = PILpr And Convert.ToInt32(DSMasa.Tables(0).Rows(i)("acome_cod")) < 0 Then
                             'actualizare stoc fara STOC
 
-                            cnvar_stoc = Convert.ToInt32(DSMasa.Tables(0).Rows(i)("cantitate")) + cnvar_stoc
+                            cnvar_stoc = Convert.ToDouble(DSMasa.Tables(0).Rows(i)("cantitate")) + cnvar_stoc
                             ' AcceptChanges right after Delete removes the row from the table, so
                             ' index i already holds the next row and is not advanced here;
                             ' advancing would skip a row.
@@ -218,7 +218,7 @@ Partial Public Class Comenzi
                                 ' Sent codes build up as "a, b, " and the trailing comma and space
                                 ' are cut off before the call.
                                 cl_comandate = cl_comandate & DSMasa.Tables(0).Rows(i)("acome_cod").ToString & ", "
-                                cnvar_stoc = Convert.ToInt32(DSMasa.Tables(0).Rows(i)("cantitate")) + cnvar_stoc
+                                cnvar_stoc = Convert.ToDouble(DSMasa.Tables(0).Rows(i)("cantitate")) + cnvar_stoc
                                 DSMasa.Tables(0).Rows(i).Delete()
                                 DSMasa.Tables(0).AcceptChanges()
                             Else
@@ -328,7 +328,8 @@ Partial Public Class Comenzi
             End Try
         End If
 
-        List("norefresh")
+        ' An emptied DSMasa is reloaded from the server, as after a deletion.
+        If DSMasa.Tables(0).Rows.Count = 0 Then List("refresh") Else List("norefresh")
 
     End Sub
 

@@ -11,7 +11,7 @@ Partial Public Class Comenzi
         maxsor = DSmstocat.Tables(0).Rows.Count
 
         For keres = 0 To maxsor - 1
-            If DSmstocat.Tables(0).Rows(keres).Item("cod") = pnparent Then pnparent = CInt(DSmstocat.Tables(0).Rows(keres).Item("parent_cod"))
+            If DSmstocat.Tables(0).Rows(keres).Item("cod") = pnparent Then pnparent = CInt(DSmstocat.Tables(0).Rows(keres).Item("parent_cod")) : Exit For
 
         Next
 
@@ -36,6 +36,7 @@ Partial Public Class Comenzi
         itm = Convert.ToInt32(actComanda.Items(mycoll.Item(0)).Tag.ToString)
         Dim MODfRM As New frmModiReteta(itm)
         MODfRM.ShowDialog()
+        MODfRM.Dispose()
         MODfRM = Nothing
 
     End Sub
@@ -67,14 +68,13 @@ Partial Public Class Comenzi
         refreshprogress.Value = 60
         refreshprogress.Refresh()
 
-        DSmstocat.Clear()
-
         _errorcounter = 0
         While (_errorcounter <= 1)
             Try
                 Sstream = New System.IO.StringReader(soapdata.GetMstocatAsXML(My.Settings.tree_id))
                 Sreader = New System.Xml.XmlTextReader(Sstream)
                 fDs.ReadXml(Sreader)
+                DSmstocat.Clear()
                 DSmstocat = fDs ' Sincro din xml
                 Exit While
             Catch SOAPe As SoapException
@@ -148,7 +148,6 @@ Partial Public Class Comenzi
 
         lbSuperChelner = False
 
-        SelectedChelner = 0
         TempSelectedZona = 0
 
         TempselectedButton = 0
@@ -156,6 +155,7 @@ Partial Public Class Comenzi
         _SelectedMasaName = SelectedMasaName
         _SelectedZona = SelectedZona
         _SelectedChelner = SelectedChelner
+        SelectedChelner = 0
         ComandaFocused = False
         Pintest = ""
         LoginFRM.PIN.Text = ""
@@ -191,6 +191,7 @@ Partial Public Class Comenzi
     Private Sub _PONT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _PONT.Click
         If TempPersoana.Contains(".") Then Exit Sub
         TempPersoana = TempPersoana & "."
+        txtCantitate.Text = TempPersoana
     End Sub
 
     Private Sub _C_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _C.Click

@@ -17,6 +17,8 @@ Public Class Orderstatus
         Try
             If DS_AcomeNelivr IsNot Nothing Then DS_AcomeNelivr.Clear()
             DS_AcomeNelivr = FillDS_AcomeNelivr()
+            ' Disposed, not only removed, so the old buttons' window handles are released.
+            Do While Me.Panel1.Controls.Count > 0 : Me.Panel1.Controls(0).Dispose() : Loop
             Me.Panel1.Controls.Clear()
 
             Dim kitem, i_index As Integer
@@ -132,8 +134,10 @@ Public Class Orderstatus
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick
 
         ' The timer keeps ticking, but it only refreshes while the parent screen is the active
-        ' one.
+        ' one. It is stopped during the refresh, so a tick during its error box starts no second one.
+        Timer1.Stop()
         If ParentFRM.Trim = StartModule.ActiveForm.Trim Then GenInterface()
+        Timer1.Start()
 
     End Sub
 

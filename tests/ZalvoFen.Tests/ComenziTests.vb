@@ -168,6 +168,14 @@ Public Class ComenziTests
 
         Send(f)
         Assert.Equal(New String() {"1|1006|1|3.5|"}, OnServer())
+
+        ' 0 typed removes the line, here the table's last one.
+        SelectLine(f, 0)
+        Ui.Tap(f.PictureBox7)
+        Keys(f, "0")
+        Assert.Empty(New Ui().Run(Sub() f.OK.PerformClick()))
+        Assert.Empty(OnServer())
+        Assert.False(f.actComanda.Visible)
     End Sub
 
     <Fact>
@@ -181,6 +189,13 @@ Public Class ComenziTests
         Assert.Equal(New String() {"1|Paine de casa|1|2.5", "2|Apa plata 0.5l|1|6"}, Listed(f).Select(Function(x) x.Replace(",", ".")).ToArray())
         Assert.Equal(New String() {"2|1101|1|6|", "1|1301|1|2.5|"}, OnServer())
         Assert.Equal("MANCARE", Sbuttons(0).Text)
+
+        ' With the server gone the menu held is kept, and the screen is left as before the tap.
+        soapdata.Url = "http://127.0.0.1:9/briviniarestaurant"
+        Assert.Contains(New Ui().Run(Sub() Ui.Tap(f.Crefresh)), Function(m) m.Contains("Eroare la Descarcare produse"))
+        Assert.Equal("MANCARE", Sbuttons(0).Text)
+        Assert.False(f.refreshprogress.Visible)
+        Assert.True(f.Ping.Enabled)
     End Sub
 
     Private Shared Sub MoreOfTheFirstArticle(ByVal r As frmModiReteta)
@@ -248,6 +263,9 @@ Public Class ComenziTests
 
         Assert.Equal(Color.FloralWhite, line.BackColor)
         Assert.Equal(0, Table(soapdata.GETCOMENZINELIVRATE(1)).Rows.Count)
+
+        panel.GenInterface()
+        Assert.True(line.IsDisposed)
     End Sub
 
     <Fact>
@@ -301,6 +319,7 @@ Public Class ComenziTests
         Call New Ui().Reply("Yes").Run(Sub() Ui.Tap(f.deleteBtn))
 
         Assert.Contains(DSMasa.Tables(0).Rows.Cast(Of DataRow)(), Function(r) CInt(r("msto_cod")) = 1006 AndAlso CInt(r("acome_cod")) > 0)
+        Assert.Equal(New String() {"1|Mici|3|10.5", "1|Paine de casa|1|2.5"}, Listed(f).Select(Function(x) x.Replace(",", ".")).ToArray())
     End Sub
 
     <Fact>

@@ -235,21 +235,21 @@ Public Class Bfonline
 			Else
 
 				Dim varfractionala As Decimal = Convert.ToDouble(iValueCantitateRotunjita * iValueValoareUnitaraRotunjita) * ptva / (100 + ptva) * (10 ^ oecr.ROTUNJIRE)
-				Dim varintreaga As Integer = Convert.ToInt32(Convert.ToDouble(iValueCantitateRotunjita * iValueValoareUnitaraRotunjita) * ptva / (100 + ptva) * (10 ^ oecr.ROTUNJIRE))
+				Dim varintreaga As Integer = Math.Truncate(varfractionala)
 				Dim tot As Decimal = varfractionala - varintreaga
 
 				If Convert.ToDouble(tot) <= 0.59 Then
-					linetva = Convert.ToInt32(Convert.ToDouble(iValueCantitateRotunjita * iValueValoareUnitaraRotunjita) * ptva / (100 + ptva) * (10 ^ oecr.ROTUNJIRE)) / (10 ^ oecr.ROTUNJIRE)
+					linetva = varintreaga / (10 ^ oecr.ROTUNJIRE)
 				Else
 					linetva = Math.Round(Convert.ToDouble(iValueCantitateRotunjita * iValueValoareUnitaraRotunjita) * ptva / (100 + ptva), oecr.ROTUNJIRE)
 				End If
 
 				varfractionala = iValueCantitateRotunjita * iValueValoareUnitaraRotunjita * (10 ^ oecr.ROTUNJIRE)
-				varintreaga = Convert.ToInt32(iValueCantitateRotunjita * iValueValoareUnitaraRotunjita * (10 ^ oecr.ROTUNJIRE))
+				varintreaga = Math.Truncate(varfractionala)
 				tot = varfractionala - varintreaga
 
 				If Convert.ToDouble(tot) <= 0.59 Then
-					linetot = CType(Convert.ToInt32((iValueCantitateRotunjita * iValueValoareUnitaraRotunjita) * (10 ^ oecr.ROTUNJIRE)) / (10 ^ oecr.ROTUNJIRE), Double)
+					linetot = CType(varintreaga / (10 ^ oecr.ROTUNJIRE), Double)
 				Else
 					linetot = Math.Round(iValueCantitateRotunjita * iValueValoareUnitaraRotunjita, oecr.ROTUNJIRE)
 				End If
@@ -269,7 +269,7 @@ Public Class Bfonline
 			' A zero or negative product becomes a value discount. A zero product appends an empty
 			' command line, and its totals are still added.
 			If iValueCantitateRotunjita * iValueValoareUnitaraRotunjita <= 0 Then
-				discount = Convert.ToDouble(iValueCantitateRotunjita * iValueValoareUnitaraRotunjita * (-1))
+				discount = Math.Round(Convert.ToDouble(iValueCantitateRotunjita * iValueValoareUnitaraRotunjita * (-1)), oecr.ROTUNJIRE, MidpointRounding.AwayFromZero)
 				Dim intreg = CType(Math.Truncate(discount), Integer)
 				Dim stringNumberValue As String = intreg.ToString.Trim
 				' The decimals are padded to ROTUNJIRE digits: 3.05 with ROTUNJIRE 2 gives a1 = 5,
@@ -314,6 +314,8 @@ Public Class Bfonline
 	End Function
 
 	Public Function Endsale(ByVal TIPPLATA As Integer) As Integer
+		' Rounded first, so a sum of line totals just under a whole amount is written as that amount.
+		total = Math.Round(total, oecr.ROTUNJIRE, MidpointRounding.AwayFromZero)
 		Dim intreg = CType(Math.Truncate(total), Integer)
 		Dim stringvaluetotal As String = intreg.ToString.Trim
 

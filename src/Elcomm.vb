@@ -117,6 +117,8 @@ Public Class Elcomm
                                "Totalul notei de plata la pret vanzare plus TVA poate fi diferit de totalul BON FISCAL.")
                     End If
                     Call soapdata.END_OF_SALE_LOCAL(System.Convert.ToInt32(ds.Tables(0).Rows(0)("np_cod").ToString))
+                Else
+                    Return -1
                 End If
             Catch ex As Exception
                 MsgBox("Imprimarea bonului local cu Elcomm a esuat " & ex.Message, MsgBoxStyle.Critical)
@@ -159,18 +161,18 @@ Public Class Elcomm
                 linetva = Math.Round((cantitt * pretv) * ptva / (100 + ptva), Convert.ToInt16(oecr.ROTUNJIRE), MidpointRounding.AwayFromZero)
             Else
                 tvainfrtn = (cantitt * pretv) * ptva / (100 + ptva) * 10 ^ oecr.ROTUNJIRE
-                tvainfrtn_int = System.Convert.ToInt32((cantitt * pretv) * ptva / (100 + ptva) * 10 ^ oecr.ROTUNJIRE)
+                tvainfrtn_int = Math.Truncate(tvainfrtn)
                 lungimeZecimale_tndiff = tvainfrtn - tvainfrtn_int
                 If lungimeZecimale_tndiff <= 0.59 Then
-                    linetva = System.Convert.ToInt32((cantitt * pretv) * ptva / (100 + ptva) * 10 ^ oecr.ROTUNJIRE) / 10 ^ oecr.ROTUNJIRE
+                    linetva = tvainfrtn_int / 10 ^ oecr.ROTUNJIRE
                 Else
                     linetva = Math.Round(cantitt * pretv * ptva / (100 + ptva), oecr.ROTUNJIRE)
                 End If
                 tn = cantitt * pretv * 10 ^ oecr.ROTUNJIRE
-                tn_int = System.Convert.ToInt32(cantitt * pretv * 10 ^ oecr.ROTUNJIRE)
+                tn_int = Math.Truncate(tn)
                 lungimeZecimale_tndiff = tn - tn_int
                 If lungimeZecimale_tndiff <= 0.59 Then
-                    linetot = System.Convert.ToInt32(cantitt * pretv * 10 ^ oecr.ROTUNJIRE) / 10 ^ oecr.ROTUNJIRE
+                    linetot = tn_int / 10 ^ oecr.ROTUNJIRE
                 Else
                     linetot = Math.Round(cantitt * pretv, oecr.ROTUNJIRE)
                 End If
@@ -250,6 +252,8 @@ Public Class Elcomm
             total -= Math.Round(discount, oecr.ROTUNJIRE, MidpointRounding.AwayFromZero)
 
         End If
+        ' Rounded first, so a sum of line totals just under a whole amount is paid as that amount.
+        total = Math.Round(total, oecr.ROTUNJIRE, MidpointRounding.AwayFromZero)
         ipartinte = Math.Truncate(total)
         total_parte_intreaga = ipartinte.ToString().Trim()
         ' A total of 23.4 with ROTUNJIRE 2 gives the fraction 40, so PV is sent as "23.40".

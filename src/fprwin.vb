@@ -33,8 +33,8 @@ End Sub
 Public Function Saleline(ByVal denarticol As String, ByVal preta As Double, ByVal cantitate As Double, ByVal ptva As Double) As Integer
     Dim liniebon As String
     Dim denumir As String = ""
-    Dim pret As Integer
-    Dim cant As Integer
+    Dim pret As Long
+    Dim cant As Long
     Dim simboltva As Integer
     Dim saletot As Integer = 0
     ' Reset first, so that after an early return LTOTAL and LTVA read 0.
@@ -226,6 +226,8 @@ Public Function Imprimabonfiscal_local(ByVal npcod As Integer) As Integer
                 End If
 
                 soapdata.END_OF_SALE_LOCAL(Convert.ToInt32(ds.Tables(0).Rows(0)("np_cod").ToString))
+            Else
+                Return (-1)
             End If
         Catch ex As Exception
             MsgBox("Imprimarea bonului local cu fprwin a esuat " & ex.Message, MsgBoxStyle.Critical)

@@ -61,12 +61,24 @@ Public Class FiscalRulesTests
         Assert.Equal(1.01, e0.totalPeLinie)
         Assert.Equal(1.0, e2.totalPeLinie)
 
+        ' From 2 on: 1.005 x 1.11 = 1.11555 is cut, 1.006 x 1.11 = 1.11666 rounded.
+        b2.Saleline("Apa", 1.11, 1.005, 9, "L", 0, "", "BAR")
+        e2.Saleline("Apa", 1.11, 1.005, 9, "L", 0)
+        Assert.Equal(New Double() {1.11, 1.11}, {b2.totalPeLinie, e2.totalPeLinie})
+        b2.Saleline("Apa", 1.11, 1.006, 9, "L", 0, "", "BAR")
+        e2.Saleline("Apa", 1.11, 1.006, 9, "L", 0)
+        Assert.Equal(New Double() {1.12, 1.12}, {b2.totalPeLinie, e2.totalPeLinie})
+
         ' fprwin rounds up with NDECROT05 = 1 and down otherwise.
         Dim f1 As fprwin = Fp(1), f0 As fprwin = Fp(0)
         f1.Saleline("Apa", 2.01, 0.5, 9)
         f0.Saleline("Apa", 2.01, 0.5, 9)
         Assert.Equal(1.01, f1.LTOTAL)
         Assert.Equal(1.0, f0.LTOTAL)
+
+        ' 100.000 x 300.00 in the register's minor units is past the Integer range.
+        Assert.Empty(New Ui().Run(Sub() Assert.Equal(0, f0.Saleline("Vin", 300, 100, 9))))
+        Assert.Equal(30000.0, f0.LTOTAL)
     End Sub
 
     <Fact>
@@ -78,6 +90,10 @@ Public Class FiscalRulesTests
         Assert.Equal("" & vbCrLf & "<<SALE>><<Ciorba>><<BUC>><<9>><<14.50>><<2.000>><<>><<BUC>>" & vbCrLf & vbCrLf & "<<DISCOUNTV>><<5.00>><<19>>" & vbCrLf,
                      vbCrLf & b.oecr.CSALECOMMANDS)
         Assert.Equal(24.0, b.totalInclusivTVA)
+        ' -0.333 x 3 = -0.999, a discount of 1.00.
+        b = Bf(0)
+        b.Saleline("Reducere", 3, -0.333, 19, "BUC", 0, "", "BUC")
+        Assert.Contains("<<DISCOUNTV>><<1.00>><<19>>", b.oecr.CSALECOMMANDS)
 
         Dim e As Elcomm = El(0)
         e.Saleline("Ciorba", 14.5, 2, 9, "BUC", 0)
@@ -124,6 +140,17 @@ Public Class FiscalRulesTests
             Assert.Equal(0, f.Endsale(mode.Key))
             Assert.EndsWith(mode.Value & vbLf & "END KARAT" & vbLf & "=== SFARSIT BON ===" & vbLf, Printed(f).Replace(vbCr, ""))
         Next
+
+        ' 0.01 + 4.89 + 0.1 adds up to just under 5 in binary.
+        Dim b1 As Bfonline = Bf(0), e1 As Elcomm = El(0)
+        For Each pret As Double In {0.01, 4.89, 0.1}
+            b1.Saleline("Apa", pret, 1, 9, "BUC", 0, "", "BAR")
+            e1.Saleline("Apa", pret, 1, 9, "BUC", 0)
+        Next
+        Assert.Equal(0, b1.Endsale(0))
+        Assert.Equal(0, e1.Endsale(0))
+        Assert.EndsWith("<<MODPLATA>><<NUMERAR>><<5.00>>" & vbCrLf, b1.oecr.CSALECOMMANDS)
+        Assert.Contains("PV;5.00;cash" & vbCrLf, e1.oecr.CSALECOMMANDS)
 
         Dim bn As Bfonline = Bf(0), en As Elcomm = El(0)
         Dim refused As List(Of String) = New Ui().Run(

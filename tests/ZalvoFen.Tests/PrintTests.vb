@@ -82,6 +82,27 @@ Public Class PrintTests
         Assert.True(printed.IndexOf(cash) < printed.IndexOf(voucher))
     End Sub
 
+    <Theory>
+    <InlineData("ELCOMM", "bonuri_elcomm.txt")>
+    <InlineData("FPRWIN", "bonuri_fprwin.txt")>
+    Public Sub ReceiptThePrinterFailsToPrintIsReported(ByVal printer As String, ByVal receipts As String)
+        ' A folder in the place of the receipts file: the printer stand-in can't write the receipt.
+        Dim blocked As String = New ConfigSettings().getPath() & receipts
+        If IO.File.Exists(blocked) Then IO.File.Delete(blocked)
+        Directory.CreateDirectory(blocked)
+        Try
+            Global.ZalvoFen.My.MySettings.Default.ImprimantaFiscala = printer
+            SendLines(1, 1, 11, "1,1103,2,8")
+            Table11Of(1)
+
+            Assert.Contains(InDialog(Function(f) f.btnNota, Function(f) f.btnBon), Function(m) m.Contains("nu a fost imprimat"))
+
+            Assert.Equal(0L, Table(soapdata.EXECSQL("SELECT bf_imprimat FROM _15notadeplata")).Rows(0)(0))
+        Finally
+            Directory.Delete(blocked)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub BillLineWithoutAPointInItsVatIsNotPrinted()
         server.Sql("UPDATE produse SET ptva = '19' WHERE msto_cod = 1103")

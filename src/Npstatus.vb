@@ -14,6 +14,8 @@ Public Class Npstatus
     Dim Npbuttons(12) As Button
     Dim Nplabels(12) As Label
     Dim Nslabels(12) As Label
+    ' True while a tick's refresh runs, so a tick during its error box starts no second one.
+    Dim lbRefresh As Boolean
 
 
     Private Function FillDS_Noteneplecate() As DataSet
@@ -68,10 +70,10 @@ Public Class Npstatus
     Private Function FillDS_Configrest(ByVal uhrcod As Integer) As DataSet
         Dim DS As DataSet = Nothing
         Try
+            DS = New DataSet("Tmp")
             Dim stringReaderchelneri As New System.IO.StringReader(soapdata.GETRESTAURANTCONFIG(uhrcod))
             Dim xmlReaderchelneri As Xml.XmlTextReader = New Xml.XmlTextReader(stringReaderchelneri)
             xmlReaderchelneri.XmlResolver = Nothing
-            DS = New DataSet("Tmp")
             DS.ReadXml(xmlReaderchelneri)
         Catch except As Web.Services.Protocols.SoapException
             MsgBox("Eroare la descarcare comenzi nelivrate (" & except.Message & ")", MsgBoxStyle.ApplicationModal + MsgBoxStyle.OkOnly, "Eroare Restaurant server")
@@ -277,13 +279,18 @@ Public Class Npstatus
 
     Private Sub Npstatus_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'get uhr id from settings
-        nUhrCod = soapdata.GetUhr_Cod(My.Settings.CodUhr)
+        ' When the server can't be reached nUhrCod stays 0, and the configuration request below
+        ' shows the error.
+        Try
+            nUhrCod = soapdata.GetUhr_Cod(My.Settings.CodUhr)
+        Catch except As Exception
+        End Try
         ' nUhrCod must be known first, because both the configuration and the waiter filter depend
         ' on it.
         DS_configrest = FillDS_Configrest(nUhrCod)
-        ' This needs the configuration reply to hold at least one table with one row. ZonaCod is
-        ' sent with every order query.
-        ZonaCod = DS_configrest.Tables(0).Rows(0)("wzona_cod")
+        ' A reply needs at least one table with one row; a failed request gives no table and
+        ' leaves ZonaCod 0. ZonaCod is sent with every order query.
+        If DS_configrest.Tables.Count <> 0 Then ZonaCod = DS_configrest.Tables(0).Rows(0)("wzona_cod")
 
         'set buttons array
         'set contor array
@@ -375,7 +382,10 @@ Public Class Npstatus
 
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        If lbRefresh Then Exit Sub
+        lbRefresh = True
         GenInterface()
+        lbRefresh = False
     End Sub
 
     Private Sub b2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b2.Click

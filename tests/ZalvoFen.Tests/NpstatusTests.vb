@@ -75,6 +75,21 @@ Public Class NpstatusTests
     End Sub
 
     <Fact>
+    Public Sub ConfigurationThatCantBeReadIsShownAndTheScreenOpensBlank()
+        BillOfTable(11)
+        server.Sql("ALTER TABLE unitati RENAME COLUMN wzona_cod TO wzona")
+        Dim f As Npstatus = Nothing
+
+        Assert.Contains(New Ui().Run(Sub() f = Open()), Function(m) m.Contains("Eroare la descarcare comenzi nelivrate ("))
+        Assert.True(f.Visible)
+        Assert.Equal("", f.sb1.Text)
+
+        soapdata.Url = "http://127.0.0.1:9/briviniarestaurant"
+        Assert.Contains(New Ui().Run(Sub() f = Open()), Function(m) m.Contains("Eroare la descarcare comenzi nelivrate ("))
+        Assert.True(f.Visible)
+    End Sub
+
+    <Fact>
     Public Sub ServerErrorIsShownAndTheSlotsLeftBlank()
         BillOfTable(11)
         Dim f As Npstatus = Open()

@@ -2,6 +2,7 @@ Imports System.IO
 Imports System.Text
 
 Public Class DataClass
+    Inherits System.ComponentModel.Component
 
     Public Sub New()
         InitializeComponent()
@@ -10,8 +11,8 @@ Public Class DataClass
     Private Sub InitializeComponent()
     End Sub
 
-    Protected Sub Dispose(ByVal disposing As Boolean)
-        Dispose(disposing)
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
     End Sub
 
 #Region "CSV import"
@@ -30,7 +31,7 @@ Public Class DataClass
 
             While sr.Peek() >= 0
 
-                Dim fields As String() = System.Text.RegularExpressions.Regex.Split(sr.ReadLine(), sepChar)
+                Dim fields As String() = System.Text.RegularExpressions.Regex.Split(sr.ReadLine(), System.Text.RegularExpressions.Regex.Escape(sepChar))
 
                 If Not firstLine Then
 
@@ -345,7 +346,7 @@ Public Class DataClass
 
 
         Dim myHeadLine As String
-        Dim sr As StreamReader
+        Dim sr As StreamReader = Nothing
         Dim sMsg As String = ""
 
         Try
@@ -361,6 +362,8 @@ Public Class DataClass
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If sr IsNot Nothing Then sr.Close()
         End Try
         Return sMsg
     End Function

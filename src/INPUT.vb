@@ -119,12 +119,12 @@ Public Class INPUT
     End Sub
 
     ''' <summary>
-    ''' Only one decimal point is allowed, and the check looks at _Pintest, not the field text:
-    ''' after "12." a second tap on the point does nothing.
+    ''' Only one decimal point is allowed, and the check looks at the field text, so a point typed
+    ''' on the keyboard counts too: after "12." a second tap on the point does nothing.
     ''' </summary>
     Private Sub punct_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles punct.Click
         Dim n As Integer
-        n = _Pintest.IndexOf(".")
+        n = CodClient.Text.IndexOf(".")
         If n < 0 Then
             _Pintest = _Pintest + "."
             CodClient.Text = CodClient.Text + "."

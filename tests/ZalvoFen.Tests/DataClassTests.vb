@@ -22,15 +22,16 @@ Public Class DataClassTests
         table.Rows.Add("1", "Ciorba")
         table.Rows.Add("2", "Friptura de porc")
         Dim file As String = Path.Combine(folder, "t.csv")
-        Dim dc As New DataClass
+        Using dc As New DataClass
 
-        dc.TABLE_TO_CSV(table, file, ";")
-        Dim back As DataTable = dc.CSV_TO_TABLE(file, ";")
+            dc.TABLE_TO_CSV(table, file, ";")
+            Dim back As DataTable = dc.CSV_TO_TABLE(file, ";")
 
-        Assert.Equal(New String() {"cod", "descriere"}, (From c As DataColumn In back.Columns Select c.ColumnName).ToArray())
-        Assert.Equal(2, back.Rows.Count)
-        Assert.Equal("Friptura de porc", back.Rows(1)("descriere"))
-        Assert.Equal("1;Ciorba" & Environment.NewLine & "2;Friptura de porc" & Environment.NewLine, dc.CSVtoSTR(file))
+            Assert.Equal(New String() {"cod", "descriere"}, (From c As DataColumn In back.Columns Select c.ColumnName).ToArray())
+            Assert.Equal(2, back.Rows.Count)
+            Assert.Equal("Friptura de porc", back.Rows(1)("descriere"))
+            Assert.Equal("1;Ciorba" & Environment.NewLine & "2;Friptura de porc" & Environment.NewLine, dc.CSVtoSTR(file))
+        End Using
     End Sub
 
     ' The packed stream: a table count, then per table its name ended by "@", the field count,

@@ -226,7 +226,7 @@ Partial Public Class Comenzi
         _PONT.Enabled = b_enabled
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles minus.Click
+    Private Sub minus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles minus.Click
         If TempPersoana = "" Then
             TempPersoana = "-"
         Else

@@ -532,7 +532,7 @@ Public Class Npstatus
         Nsbtnclick(sender)
     End Sub
 
-    Private Sub Label6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbns12.Click
+    Private Sub lbns12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbns12.Click
 
     End Sub
 

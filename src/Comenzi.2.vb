@@ -41,7 +41,6 @@ Partial Public Class Comenzi
         b1.Visible = False : b2.Visible = False : b3.Visible = False : b4.Visible = False
         b5.Visible = False : b6.Visible = False : b7.Visible = False : b8.Visible = False
         b9.Visible = False : b10.Visible = False : b11.Visible = False : b12.Visible = False
-        Dim DS As New DataSet
         Me.Text = SelectedMasaName
 
         Dim dt As DataTable
@@ -172,7 +171,6 @@ Partial Public Class Comenzi
         sb1.Visible = False : sb2.Visible = False : sb3.Visible = False : sb4.Visible = False
         sb5.Visible = False : sb6.Visible = False : sb7.Visible = False : sb8.Visible = False
         sb9.Visible = False : sb10.Visible = False : sb11.Visible = False : sb12.Visible = False
-        Dim DS As New DataSet
         Me.Text = SelectedMasaName
         Dim pp As Integer
         Dim dt As New DataTable

@@ -143,11 +143,11 @@ Partial Public Class Comenzi
             ' A row that fails to convert shows an error and is skipped, and the remaining rows
             ' are still listed.
             Try
-                RcNr = DSMasaGrupata.Tables(0).Rows(t)("nr_client".ToString)
-                RcDescr = DSMasaGrupata.Tables(0).Rows(t)("descriere".ToString)
-                RcCant = DSMasaGrupata.Tables(0).Rows(t)("cantitate".ToString)
-                RcPret = DSMasaGrupata.Tables(0).Rows(t)("pret_v".ToString)
-                RcMstoCod = DSMasaGrupata.Tables(0).Rows(t)("msto_cod".ToString)
+                RcNr = DSMasaGrupata.Tables(0).Rows(t)("nr_client")
+                RcDescr = DSMasaGrupata.Tables(0).Rows(t)("descriere")
+                RcCant = DSMasaGrupata.Tables(0).Rows(t)("cantitate")
+                RcPret = DSMasaGrupata.Tables(0).Rows(t)("pret_v")
+                RcMstoCod = DSMasaGrupata.Tables(0).Rows(t)("msto_cod")
                 itemcol = New ListViewItem(RcNr)
                 itemcol.SubItems.Add(RcDescr)
                 itemcol.SubItems.Add(RcCant)
@@ -177,12 +177,9 @@ Partial Public Class Comenzi
             actComanda.Refresh()
         End If
 
-        Dim TO1II As Object
-
         ' pret_v is summed as stored, without multiplying by cantitate. For example, rows with
         ' 12.5 and 7 give TotalM 19.5.
-        TO1II = DSMasaGrupata.Tables(0).Compute("sum(pret_v)", "")
-        TotalM = CDbl(TO1II)
+        TotalM = CDbl(DSMasaGrupata.Tables(0).Compute("sum(pret_v)", ""))
         CalcPers(SelectedPersoana)
 
         actComanda.EndUpdate()
@@ -197,22 +194,22 @@ Partial Public Class Comenzi
     ''' DSMasa, otherwise decides from the first row's acome_cod.
     ''' </summary>
     Private Function procesat() As Boolean
-        Dim JJJ As Integer
+        Dim i As Integer
         With DSMasa
 
             If DSMasa.Tables(0).Rows.Count = 0 Then
                 procesat = True
                 Exit Function
             End If
-            For JJJ = 0 To .Tables(0).Rows.Count - 1
-                If .Tables(0).Rows(JJJ).Item("acome_cod") < 0 Then
+            For i = 0 To .Tables(0).Rows.Count - 1
+                If .Tables(0).Rows(i).Item("acome_cod") < 0 Then
                     procesat = True
                     Exit Function
                 Else
                     procesat = False
                     Exit Function
                 End If
-            Next JJJ
+            Next i
 
         End With
     End Function
@@ -439,7 +436,6 @@ Partial Public Class Comenzi
         Dim MenuCmdString As String
         Dim Cp As Integer
         Dim flagvirgula As Boolean
-        Dim scode As String
 
 
         Dim fltrdt As DataTable
@@ -466,24 +462,15 @@ Partial Public Class Comenzi
                 flagvirgula = False
                 If DSMasa.Tables(0).Rows(i)("acome_cod") < 0 Then
                     MenuCmdString = MenuCmdString + "-1" & ","
-                    scode = DSMasa.Tables(0).Rows(i)("acome_cod".ToString)
-                    MenuCmdString = MenuCmdString + scode & ","
+                    MenuCmdString = MenuCmdString + DSMasa.Tables(0).Rows(i)("acome_cod").ToString & ","
                     MenuCmdString = MenuCmdString + SelectedZona.ToString & ","
                     MenuCmdString = MenuCmdString + SelectedMasa.ToString & ","
                     MenuCmdString = MenuCmdString + SelectedChelner.ToString & ","
                     MenuCmdString = MenuCmdString + DSMasa.Tables(0).Rows(i)("nr_client").ToString & ","
 
-                    Dim RawMstoCod As String
-                    RawMstoCod = DSMasa.Tables(0).Rows(i)("msto_cod".ToString)
-                    MenuCmdString = MenuCmdString + RawMstoCod & ","
-
-                    Dim Raw As String
-                    Raw = DSMasa.Tables(0).Rows(i)("cantitate".ToString)
-                    MenuCmdString = MenuCmdString + Raw & ","
-
-                    Dim Super As String
-                    Super = DSMasa.Tables(0).Rows(i)("pret_v".ToString)
-                    MenuCmdString = MenuCmdString + Super & ","
+                    MenuCmdString = MenuCmdString + DSMasa.Tables(0).Rows(i)("msto_cod").ToString & ","
+                    MenuCmdString = MenuCmdString + DSMasa.Tables(0).Rows(i)("cantitate").ToString & ","
+                    MenuCmdString = MenuCmdString + DSMasa.Tables(0).Rows(i)("pret_v").ToString & ","
 
                     If Not flagvirgula Then
                         MenuCmdString = MenuCmdString + Msgfrm.TXTMSG.Text.Trim + ","
@@ -559,8 +546,6 @@ Partial Public Class Comenzi
     ''' contacting the server.
     ''' </summary>
     Private Sub BSelect(ByVal nr As Integer)
-        Dim X As Exception
-
         ' A button with empty text is unused, so the tap is ignored.
         If Sbuttons(nr).Text = "" Then
             PinBox.Focus()
@@ -600,7 +585,7 @@ Partial Public Class Comenzi
             ' does not update.
             Try
                 List("norefresh")
-            Catch X
+            Catch ex As Exception
             End Try
 
         End If

@@ -34,10 +34,10 @@ Partial Public Class Comenzi
             Exit Sub
         End If
         itm = Convert.ToInt32(actComanda.Items(mycoll.Item(0)).Tag.ToString)
-        Dim MODfRM As New frmModiReteta(itm)
-        MODfRM.ShowDialog()
-        MODfRM.Dispose()
-        MODfRM = Nothing
+        Dim ModFrm As New frmModiReteta(itm)
+        ModFrm.ShowDialog()
+        ModFrm.Dispose()
+        ModFrm = Nothing
 
     End Sub
     Private Sub PictureBox13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox13.Click
@@ -115,11 +115,8 @@ Partial Public Class Comenzi
         Ping.Stop()
         Dim tmpValoare As Double
 
-        Dim o As Object
         Try
-            o = Nothing
-            o = DSMasaGrupata.Tables(0).Compute("sum(pret_v)", "nr_client = " & Nr.ToString)
-            tmpValoare = CDbl(o)
+            tmpValoare = CDbl(DSMasaGrupata.Tables(0).Compute("sum(pret_v)", "nr_client = " & Nr.ToString))
         Catch ex As Exception
             SelPersTotal.Text = " "
         End Try

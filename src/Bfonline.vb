@@ -76,7 +76,7 @@ Public Class Bfonline
 		Dim ds As New DataSet
 		Dim StringXmlReader As StringReader = Nothing
 		Dim xmlreader As XmlReader = Nothing
-		Dim siruririduri As String = String.Empty
+		Dim antet As String = String.Empty
 
 		Try
 			initBon()
@@ -122,7 +122,7 @@ Public Class Bfonline
 				strad = ds1.Tables(0).Rows(0)("CLIE_STRAD").ToString.Trim
 				num = ds1.Tables(0).Rows(0)("CLIE_NR").ToString.Trim
 				jud = ds1.Tables(0).Rows(0)("CLIE_JUD").ToString.Trim
-				siruririduri = String.Format("<<HEADERDATA>><<{0}>><<{1}>><<{2}>><<FS>>", varpfi, numepar, String.Format("{0} {1} NR.{2} {3}", locant, strad, num, jud))
+				antet = String.Format("<<HEADERDATA>><<{0}>><<{1}>><<{2}>><<FS>>", varpfi, numepar, String.Format("{0} {1} NR.{2} {3}", locant, strad, num, jud))
 
 			End If
 
@@ -143,7 +143,7 @@ Public Class Bfonline
 
 				' The customer header comes first. With no customer row it is empty, and the
 				' command text starts with a blank line.
-				oecr.CSALECOMMANDS = siruririduri & vbCrLf
+				oecr.CSALECOMMANDS = antet & vbCrLf
 				For x As Integer = 0 To ds.Tables(0).Rows.Count - 1
 
 					preta = Convert.ToDouble(ds.Tables(0).Rows(x)("pret_a"))
@@ -249,7 +249,7 @@ Public Class Bfonline
 				tot = varfractionala - varintreaga
 
 				If Convert.ToDouble(tot) <= 0.59 Then
-					linetot = CType(varintreaga / (10 ^ oecr.ROTUNJIRE), Double)
+					linetot = varintreaga / (10 ^ oecr.ROTUNJIRE)
 				Else
 					linetot = Math.Round(iValueCantitateRotunjita * iValueValoareUnitaraRotunjita, oecr.ROTUNJIRE)
 				End If
@@ -298,8 +298,7 @@ Public Class Bfonline
 				stringNumberDecimal = a1.ToString.Trim.PadLeft(oecr.ROTUNJIRE, "0")
 				Dim pret As String = String.Format("{0}.{1}", stringNumberValue, stringNumberDecimal)
 
-				Dim siruririduri As String = "<<SALE>>" & String.Format("<<{0}>><<{1}>><<{2}>><<{3}>><<{4}>><<{5}>><<{6}>>", denarticol, um.Trim, sValuePtva, pret.Trim, cantitate1, denopt.Trim, grupa.Trim)
-				value = siruririduri
+				value = "<<SALE>>" & String.Format("<<{0}>><<{1}>><<{2}>><<{3}>><<{4}>><<{5}>><<{6}>>", denarticol, um.Trim, sValuePtva, pret.Trim, cantitate1, denopt.Trim, grupa.Trim)
 			End If
 
 			total += linetot

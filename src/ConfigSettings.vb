@@ -10,7 +10,7 @@ Class ConfigSettings
         Return System.Reflection.Assembly.GetExecutingAssembly().Location() + ".sgconfig"
     End Function
     Public Function getPath() As String
-        Dim cPath As String = System.Reflection.Assembly.GetExecutingAssembly().Location().ToString()
+        Dim cPath As String = System.Reflection.Assembly.GetExecutingAssembly().Location()
         Return cPath.Replace(System.Reflection.Assembly.GetExecutingAssembly().GetName().Name + ".exe", "").Trim()
     End Function
     Private Function getUserSettings(ByVal cSourceXMLFile As String) As XmlDocument

@@ -140,8 +140,6 @@ Public Class DataClass
         Dim ii As Integer
         ii = Convert.ToInt32(HexStr, 16)
 
-        Dim t1 As Integer = ii
-
         Try
             If ii > 0 Then
                 ii = ii - (Integer.MaxValue) - 1
@@ -179,7 +177,7 @@ Public Class DataClass
                 TempInt2 = TempInt2 + 1
             Loop
 
-            Path2 = Path2.Substring(0, Len(Path2) - 1 - 0)
+            Path2 = Path2.Substring(0, Len(Path2) - 1)
 
             Dim nr As Integer = CInt(Val(BinIntToStr(Stream, TempInt2)))
             TempInt2 = TempInt2 + 4
@@ -342,9 +340,6 @@ Public Class DataClass
     End Function
 
     Public Function CSVtoSTR(ByVal lcfilename As String) As String
-        Dim nr As Integer
-
-
         Dim myHeadLine As String
         Dim sr As StreamReader = Nothing
         Dim sMsg As String = ""
@@ -354,7 +349,6 @@ Public Class DataClass
 
             myHeadLine = sr.ReadLine()
 
-            nr = 0
             Dim nr2 As Integer = myHeadLine.Length
             sMsg = sr.ReadToEnd()
 

@@ -74,7 +74,7 @@ Public Class Elcomm
         Dim denart As String
         Dim cantit As Double
         Dim tempstr As String
-        Dim cod_art As String
+        Dim strptva As String
         Try
             ' Clears the totals and both command lists so that nothing from the previous bill
             ' reaches this receipt.
@@ -87,18 +87,16 @@ Public Class Elcomm
             xmlr = New System.Xml.XmlTextReader(strreader)
             ds = New DataSet
             ds.ReadXml(xmlr)
-            Dim o As Integer = 0
-            Dim total_pret_vanzare_la_pret_vanzare As Double = 0.0
             Try
                 For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
                     pretv = Convert.ToDouble(ds.Tables(0).Rows(i)("pret_a"))
                     denart = ds.Tables(0).Rows(i)("descriere")
                     cantit = Convert.ToDouble(ds.Tables(0).Rows(i)("cantitate"))
-                    cod_art = ds.Tables(0).Rows(i)("ptva").ToString
+                    strptva = ds.Tables(0).Rows(i)("ptva").ToString
                     ' Keeps the text before the first '.', so "19.00" gives a rate of 19. A value
                     ' with no '.' makes Substring throw, and the whole bill returns -1.
-                    cod_art = cod_art.Substring(0, cod_art.IndexOf("."))
-                    Dim ptva As Integer = Convert.ToInt32(cod_art)
+                    strptva = strptva.Substring(0, strptva.IndexOf("."))
+                    Dim ptva As Integer = Convert.ToInt32(strptva)
                     Dim masu_id As String = ds.Tables(0).Rows(i)("masu_id")
                     ' The row index is passed on as the record number that goes into ABORCODES for
                     ' this sale line.
@@ -113,7 +111,7 @@ Public Class Elcomm
                 End If
                 If oecr.IMPRIMABON = 0 Then
                     If Not soapdata.FIX_NP_TOT(npcod, oecr.ROTUNJIRE, oecr.ROTUNJIRE, oecr.NDECROTCANT, oecr.NDECROT05, oecr.ROTUNJIRE, oecr.ROTUNJIRE, oecr.SCUTNIVEL) Then
-                        MsgBox("Eroare la corectarea pretului de vanzare la nota de plata creata." & Chr(13) & Chr(10) & _
+                        MsgBox("Eroare la corectarea pretului de vanzare la nota de plata creata." & vbCrLf & _
                                "Totalul notei de plata la pret vanzare plus TVA poate fi diferit de totalul BON FISCAL.")
                     End If
                     Call soapdata.END_OF_SALE_LOCAL(System.Convert.ToInt32(ds.Tables(0).Rows(0)("np_cod").ToString))

@@ -8,7 +8,7 @@ Public Class Orderstatus
     Public Sub GenInterface()
 
         Dim NewButton As Button
-        Dim StbprodName, StrQty, masaname, nume, strmasa_nume As String
+        Dim StbprodName, StrQty, nume, strmasa_nume As String
 
         Dim top_val As Short = 0
         ' Clicks stay blocked while the buttons are rebuilt. The panel is re-enabled even when the
@@ -31,16 +31,15 @@ Public Class Orderstatus
                 ' With 50-pixel steps, a 554-pixel panel shows at most 11 orders. Later rows
                 ' appear only as earlier ones leave the list.
                 If top_val <= Me.Panel1.Height Then
-                    masaname = CStr(DS_AcomeNelivr.Tables(0).Rows(i_index)("descriere"))
+                    StbprodName = CStr(DS_AcomeNelivr.Tables(0).Rows(i_index)("descriere"))
                     strmasa_nume = CStr(DS_AcomeNelivr.Tables(0).Rows(i_index)("masa_name"))
                     nume = CStr(DS_AcomeNelivr.Tables(0).Rows(i_index)("ch_name"))
 
                     ' These limits keep each of the three text lines within the 170-pixel button.
-                    If masaname.Trim.Length > 24 Then masaname = masaname.Trim.Substring(0, 24)
+                    If StbprodName.Trim.Length > 24 Then StbprodName = StbprodName.Trim.Substring(0, 24)
                     If strmasa_nume.Trim.Length > 11 Then strmasa_nume = strmasa_nume.Trim.Substring(0, 11)
                     If nume.Trim.Length > 11 Then nume = nume.Trim.Substring(0, 11)
 
-                    StbprodName = masaname
                     ' CInt rounds half to even, so a quantity of 2.5 shows as 2.
                     StrQty = CInt(DS_AcomeNelivr.Tables(0).Rows(i_index)("cantitate")).ToString
                     nume = strmasa_nume & "/" & nume

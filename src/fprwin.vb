@@ -80,7 +80,7 @@ Public Function Saleline(ByVal denarticol As String, ByVal preta As Double, ByVa
             oecr.CSALECOMMANDS += liniebon & vbNewLine
         End If
     Catch ex As Exception
-        MsgBox("Eroare la preparare comanda vanzare:" & ex.Message & " " & denumir.ToString.Trim)
+        MsgBox("Eroare la preparare comanda vanzare:" & ex.Message & " " & denumir.Trim)
         Return (-1)
     End Try
     Try
@@ -176,32 +176,28 @@ Public Function Imprimabonfiscal_local(ByVal npcod As Integer) As Integer
     Dim denumire As String
     Dim cant As Double
     Dim pret As Double
-    Dim ndecrot As Integer
     Dim ptval As Integer
-    Dim vb As String
-    Dim qt As Double
-    Dim enc As Integer
+    Dim tempstr As String
+    Dim tipplata As Integer
 
     Try
-        vb = soapdata.IMPRIMABF_TOATE_NP_COD(npcod, True)
-        If vb = "" Then Return (-1)
-        xmlSR = New System.IO.StringReader(vb)
+        tempstr = soapdata.IMPRIMABF_TOATE_NP_COD(npcod, True)
+        If tempstr = "" Then Return (-1)
+        xmlSR = New System.IO.StringReader(tempstr)
         xmlR = New System.Xml.XmlTextReader(xmlSR)
         ds = New DataSet
         ds.ReadXml(xmlR)
-        ndecrot = 0
-        qt = 0
         Try
             BfFprwin.Initsale()
             For i = 0 To ds.Tables(0).Rows.Count - 1
                 pret = Convert.ToDouble(ds.Tables(0).Rows(i)("pret_a"))
                 denumire = ds.Tables(0).Rows(i)("descriere")
                 cant = Convert.ToDouble(ds.Tables(0).Rows(i)("cantitate"))
-                vb = ds.Tables(0).Rows(i)("ptva").ToString
+                tempstr = ds.Tables(0).Rows(i)("ptva").ToString
                 ' Keeps the whole-percent part, so "19.00" becomes 19. A value with no "." makes
                 ' Substring throw, which returns -1.
-                vb = vb.Substring(0, vb.IndexOf("."))
-                ptval = Convert.ToInt32(vb)
+                tempstr = tempstr.Substring(0, tempstr.IndexOf("."))
+                ptval = Convert.ToInt32(tempstr)
                 ' Any failed line aborts before Endsale, so no closing records are added.
                 If BfFprwin.Saleline(denumire, pret, cant, ptval) >= 0 Then
                 Else
@@ -210,9 +206,9 @@ Public Function Imprimabonfiscal_local(ByVal npcod As Integer) As Integer
             Next
 
             ' end bf vinzare fiscala
-            enc = 0
-            enc = soapdata.GETNPTYPE(npcod)
-            If BfFprwin.Endsale(enc) <> 0 Then
+            tipplata = 0
+            tipplata = soapdata.GETNPTYPE(npcod)
+            If BfFprwin.Endsale(tipplata) <> 0 Then
                 Return (-1)
             End If
 

@@ -231,16 +231,16 @@ Public Class frmModiReteta
         Dim nTmp1 As Double
         Dim nTmp2 As Double
         Dim tbcantImp As TextBox = CType(CantImpArray(nTag), TextBox)
-        Dim nCant As TextBox = CantArray(nTag)
+        Dim tbCant As TextBox = CantArray(nTag)
 
-        nTmp1 = CDbl(nCant.Text)
+        nTmp1 = CDbl(tbCant.Text)
         nTmp2 = CType(tbcantImp.Text, Double)
 
         nTmp1 = nTmp1 + nTmp2
 
         ' A result below zero is ignored, so the consumed quantity never goes negative.
         If (nTmp1 >= 0) Then
-            nCant.Text = nTmp1.ToString
+            tbCant.Text = nTmp1.ToString
         End If
     End Sub
 
@@ -249,13 +249,13 @@ Public Class frmModiReteta
         Dim nTmp1 As Double
         Dim nTmp2 As Double
         Dim tbcantImp As TextBox = CType(CantImpArray(nTag), TextBox)
-        Dim nCant As TextBox = CantArray(nTag)
+        Dim tbCant As TextBox = CantArray(nTag)
 
-        nTmp1 = CDbl(nCant.Text)
+        nTmp1 = CDbl(tbCant.Text)
         nTmp2 = CType(tbcantImp.Text, Double)
         nTmp1 = nTmp1 - nTmp2
         If (nTmp1 >= 0) Then
-            nCant.Text = nTmp1.ToString
+            tbCant.Text = nTmp1.ToString
         End If
     End Sub
 

@@ -92,7 +92,7 @@ Public Class INPUT
     ''' leaves i_Voucher_cod unchanged.
     ''' </summary>
     Private Sub CodClient_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles CodClient.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             _Pintest = CodClient.Text
             _Pintest = _Pintest.Replace("%", "")
             _Pintest = _Pintest.Replace("?", "")

@@ -272,12 +272,12 @@ Public Class ComenziTests
     Public Sub PinInPinBoxChangesTheWaiterAndAnUnknownOneIsRefused()
         Dim f As Comenzi = Open()
         f.PinBox.Text = "5555"
-        Dim messages As List(Of String) = New Ui().Run(Sub() Ui.Call_(f, "PinBox_KeyPress", f.PinBox, New KeyPressEventArgs(ChrW(13))))
+        Dim messages As List(Of String) = New Ui().Run(Sub() Ui.Call_(f, "PinBox_KeyPress", f.PinBox, New KeyPressEventArgs(ControlChars.Cr)))
         Assert.Contains("Utilizator inexistent", Assert.Single(messages))
         Assert.True(f.Visible)
 
         f.PinBox.Text = "2222"
-        Ui.Call_(f, "PinBox_KeyPress", f.PinBox, New KeyPressEventArgs(ChrW(13)))
+        Ui.Call_(f, "PinBox_KeyPress", f.PinBox, New KeyPressEventArgs(ControlChars.Cr))
         Assert.Equal(2, SelectedChelner)
         Assert.False(f.Visible)
     End Sub

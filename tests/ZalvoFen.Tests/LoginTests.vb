@@ -24,7 +24,7 @@ Public Class LoginTests
 
                 ' a card reader types the PIN into Pinbox and ends it with Enter
                 LoginFRM.Pinbox.Text = "2222"
-                Ui.Call_(LoginFRM, "Pinbox_KeyPress", LoginFRM.Pinbox, New KeyPressEventArgs(ChrW(13)))
+                Ui.Call_(LoginFRM, "Pinbox_KeyPress", LoginFRM.Pinbox, New KeyPressEventArgs(ControlChars.Cr))
                 Assert.Equal(2, SelectedChelner)
 
                 Keys(LoginFRM, "5555")
@@ -61,7 +61,7 @@ Public Class LoginTests
         Dim messages As List(Of String) = ui.Run(
             Sub()
                 LoginFRM.Pinbox.Text = "1111"
-                Ui.Call_(LoginFRM, "Pinbox_KeyPress", LoginFRM.Pinbox, New KeyPressEventArgs(ChrW(13)))
+                Ui.Call_(LoginFRM, "Pinbox_KeyPress", LoginFRM.Pinbox, New KeyPressEventArgs(ControlChars.Cr))
             End Sub)
 
         Assert.Empty(messages)

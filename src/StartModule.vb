@@ -78,9 +78,8 @@ Module StartModule
         Dim fInput As New INPUT
         fInput.lblMessage.Text = "Cod supervizor"
         fInput.ShowDialog()
-        For Each rw As DataRow In DSchelneri.Tables(0).Rows
-            If _Pintest <> "" AndAlso rw("CH_PIN").ToString = _Pintest AndAlso CBool(rw("CH_SUPER")) Then lbSuperChelner = True
-        Next
+        Dim rw As DataRow = LoginOut.ChelnerCuPin(_Pintest)
+        If rw IsNot Nothing AndAlso CBool(rw("CH_SUPER")) Then lbSuperChelner = True
         If Not lbSuperChelner Then MsgBox("Cod supervizor incorect !", MsgBoxStyle.Exclamation, "Supervizor")
         Return lbSuperChelner
     End Function

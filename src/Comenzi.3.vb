@@ -236,8 +236,8 @@ Partial Public Class Comenzi
 
 
     Private Sub deleteBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles deleteBtn.Click
-        Dim zsco As String
-        Dim sco As Integer
+        Dim snr_client As String
+        Dim smsto_cod As Integer
         Dim input As Integer
 
         Dim index As ListView.SelectedIndexCollection
@@ -256,10 +256,10 @@ Partial Public Class Comenzi
         If input = vbYes Then
 
             index = actComanda.SelectedIndices
-            zsco = actComanda.Items.Item((index(0))).Text
-            sco = Convert.ToInt32(actComanda.Items.Item((index(0))).Tag.ToString())
+            snr_client = actComanda.Items.Item((index(0))).Text
+            smsto_cod = Convert.ToInt32(actComanda.Items.Item((index(0))).Tag.ToString())
 
-            stergepoz(zsco, sco)
+            stergepoz(snr_client, smsto_cod)
 
         Else
             Exit Sub
@@ -272,8 +272,7 @@ Partial Public Class Comenzi
     ''' deleted on the server, and removed locally only if the server returns True.
     ''' </summary>
     Private Sub stergepoz(ByVal snr_client As String, ByVal smsto_cod As Integer)
-        Dim delsozstart As String
-        Dim Sz As String
+        Dim acodes As String
 
         Dim t As Integer
         Dim y As Integer
@@ -286,7 +285,6 @@ Partial Public Class Comenzi
 
         Debug = "SysDebug 1.0"
 
-        delsozstart = ""
         outtrans = False
         t = 0
 
@@ -336,18 +334,17 @@ Partial Public Class Comenzi
         ' Only rows with acome_cod >= 0 can still match at this point.
         Cp = DSMasa.Tables(0).Rows.Count
 
-        Sz = ""
+        acodes = ""
         For y = 0 To Cp - 1
             If Convert.ToInt32(DSMasa.Tables(0).Rows(y)("nr_client").ToString) = Convert.ToInt32(snr_client) And Convert.ToInt32(DSMasa.Tables(0).Rows(y)("msto_cod")) = smsto_cod Then
-                delsozstart = DSMasa.Tables(0).Rows(y)("acome_cod").ToString
-                Sz = Sz + delsozstart + ", "
+                acodes = acodes + DSMasa.Tables(0).Rows(y)("acome_cod").ToString + ", "
             End If
         Next
 
-        If Sz <> "" Then
+        If acodes <> "" Then
 
             ' Drops the trailing ", ". For example, "101, 102, " becomes "101, 102".
-            Sz = Sz.Substring(0, Len(Sz) - 2)
+            acodes = acodes.Substring(0, Len(acodes) - 2)
 
             Debug = "Counting DSMASA - 2"
 
@@ -363,7 +360,7 @@ Partial Public Class Comenzi
             ' is shown.
             For _errorcounter = 0 To 1
                 Try
-                    If soapdata.STERGEACOMENZI(Sz) Then
+                    If soapdata.STERGEACOMENZI(acodes) Then
                         t = 0
                         While t < DSMasa.Tables(0).Rows.Count
                             If Convert.ToInt32(DSMasa.Tables(0).Rows(t)("nr_client").ToString) = Convert.ToInt32(snr_client) And Convert.ToInt32(DSMasa.Tables(0).Rows(t)("msto_cod")) = smsto_cod Then
@@ -383,7 +380,7 @@ Partial Public Class Comenzi
                                 t = t + 1
                             End If
                         End While
-                        Sz = ""
+                        acodes = ""
                     End If
                     Exit For
                 Catch ex As Web.Services.Protocols.SoapException
@@ -401,8 +398,8 @@ Partial Public Class Comenzi
         End If
 
         ' Grouped rows for this client and product are removed once none of its lines is left:
-        ' Sz is emptied when the server has deleted the sent ones, so a line it keeps stays listed.
-        If Sz = "" Then
+        ' acodes is emptied when the server has deleted the sent ones, so a line it keeps stays listed.
+        If acodes = "" Then
             t = 0
             While t < DSMasaGrupata.Tables(0).Rows.Count
                 If Convert.ToInt32(DSMasaGrupata.Tables(0).Rows(t)("nr_client").ToString) = Convert.ToInt32(snr_client) And Convert.ToInt32(DSMasaGrupata.Tables(0).Rows(t)("msto_cod")) = smsto_cod Then

@@ -19,7 +19,6 @@ Public Class Orderstatus
             DS_AcomeNelivr = FillDS_AcomeNelivr()
             ' Disposed, not only removed, so the old buttons' window handles are released.
             Do While Me.Panel1.Controls.Count > 0 : Me.Panel1.Controls(0).Dispose() : Loop
-            Me.Panel1.Controls.Clear()
 
             Dim kitem, i_index As Integer
             ' An empty or failed download throws here, and the catch below swallows it. The panel

@@ -102,13 +102,13 @@ Public Class Operations
                 Throw New ArgumentException("masa " & masa & " nu exista in zona " & zona)
             End If
             If Scalar("SELECT ch_cod FROM chelneri WHERE ch_cod = @c", "@c", ch) Is Nothing Then Throw New ArgumentException("chelnerul " & ch & " nu exista")
-            Dim name = Scalar("SELECT descriere FROM produse WHERE msto_cod = @p", "@p", msto)
-            If name Is Nothing Then Throw New ArgumentException("produsul " & msto & " nu exista")
+            Dim product = Table("p", "descriere:str,pret_a:dbl", "SELECT descriere, pret_a FROM produse WHERE msto_cod = @p", "@p", msto)
+            If product.Rows.Count = 0 Then Throw New ArgumentException("produsul " & msto & " nu exista")
             Dim qty As Double, price As Double, message As String = Nothing
-            SplitQuantityPrice(rec.GetRange(7, rec.Count - 7), CDbl(Scalar("SELECT pret_a FROM produse WHERE msto_cod = @p", "@p", msto)), qty, price, message)
+            SplitQuantityPrice(rec.GetRange(7, rec.Count - 7), CDbl(product.Rows(0)("pret_a")), qty, price, message)
             Exec("INSERT INTO acomenzi (zona_cod, masa_cod, ch_cod, nr_client, msto_cod, descriere, cantitate, pret_v, mesaj, dt) " &
                  "VALUES (@z, @m, @c, @n, @p, @d, @q, @v, @msg, @dt)", "@z", zona, "@m", masa, "@c", ch, "@n", Int(rec(5)),
-                 "@p", msto, "@d", name, "@q", qty, "@v", price, "@msg", message, "@dt", NowText())
+                 "@p", msto, "@d", product.Rows(0)("descriere"), "@q", qty, "@v", price, "@msg", message, "@dt", NowText())
             Dim code = CInt(Scalar("SELECT last_insert_rowid()"))
             newCodes(Int(rec(1))) = code
             answer.Add(code.ToString(Inv))

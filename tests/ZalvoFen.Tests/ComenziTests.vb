@@ -21,9 +21,9 @@ Public Class ComenziTests
         Return buttons.Select(Function(b) b.Text).ToArray()
     End Function
 
-    ''' <summary>The lines listed: guest, product, quantity, value.</summary>
+    ''' <summary>The lines listed: guest, product, quantity, value, with a decimal point whatever the culture.</summary>
     Private Shared Function Listed(ByVal f As Comenzi) As String()
-        Return f.actComanda.Items.Cast(Of ListViewItem)().Select(Function(i) String.Join("|", i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Take(4).Select(Function(s) s.Text))).ToArray()
+        Return f.actComanda.Items.Cast(Of ListViewItem)().Select(Function(i) String.Join("|", i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Take(4).Select(Function(s) s.Text)).Replace(",", ".")).ToArray()
     End Function
 
     Private Shared Sub SelectLine(ByVal f As Comenzi, ByVal index As Integer)
@@ -106,7 +106,7 @@ Public Class ComenziTests
         Assert.Equal("3", f.nPERS.Text)
         f.b5.PerformClick()
 
-        Assert.Equal(New String() {"1|Paine de casa|3|7.5", "3|Paine de casa|1|2.5"}, Listed(f).Select(Function(s) s.Replace(",", ".")).ToArray())
+        Assert.Equal(New String() {"1|Paine de casa|3|7.5", "3|Paine de casa|1|2.5"}, Listed(f))
         Assert.Equal("Masa 1 : " & (10.0).ToString(), f.nMASA.Text)
     End Sub
 
@@ -125,7 +125,7 @@ Public Class ComenziTests
 
         Assert.Equal(New String() {"1|1301|2|2.5|fara sare", "2|1006|1|3.5|fara sare"}, OnServer())
         Assert.All(DSMasa.Tables(0).Rows.Cast(Of DataRow)().Skip(1), Sub(r) Assert.True(CInt(r("acome_cod")) > 0))
-        Assert.Equal(New String() {"1|Paine de casa|2|5", "2|Mici|1|3.5"}, Listed(f).Select(Function(s) s.Replace(",", ".")).ToArray())
+        Assert.Equal(New String() {"1|Paine de casa|2|5", "2|Mici|1|3.5"}, Listed(f))
     End Sub
 
     <Fact>
@@ -133,7 +133,7 @@ Public Class ComenziTests
         SendLines(1, 1, 11, "1,1006,2,3.5")
         Dim f As Comenzi = Open()
         f.b5.PerformClick()
-        Assert.Equal(New String() {"1|Mici|2|7", "1|Paine de casa|1|2.5"}, Listed(f).Select(Function(x) x.Replace(",", ".")).ToArray())
+        Assert.Equal(New String() {"1|Mici|2|7", "1|Paine de casa|1|2.5"}, Listed(f))
 
         SelectLine(f, 1)
         Assert.Equal(New String() {" Stergeti pozitia din comanda ? "}, New Ui().Reply("Yes").Run(Sub() Ui.Tap(f.deleteBtn)))
@@ -163,7 +163,7 @@ Public Class ComenziTests
         Assert.Equal("1", f.txtCantitate.Text)
 
         Assert.Empty(New Ui().On(Code("9999")).Run(Sub() f.OK.PerformClick()))
-        Assert.Equal(New String() {"1|Mici|1|3.5"}, Listed(f).Select(Function(x) x.Replace(",", ".")).ToArray())
+        Assert.Equal(New String() {"1|Mici|1|3.5"}, Listed(f))
         Assert.Empty(OnServer())
 
         Send(f)
@@ -186,7 +186,7 @@ Public Class ComenziTests
 
         Ui.Tap(f.Crefresh)
 
-        Assert.Equal(New String() {"1|Paine de casa|1|2.5", "2|Apa plata 0.5l|1|6"}, Listed(f).Select(Function(x) x.Replace(",", ".")).ToArray())
+        Assert.Equal(New String() {"1|Paine de casa|1|2.5", "2|Apa plata 0.5l|1|6"}, Listed(f))
         Assert.Equal(New String() {"2|1101|1|6|", "1|1301|1|2.5|"}, OnServer())
         Assert.Equal("MANCARE", Sbuttons(0).Text)
 
@@ -319,7 +319,7 @@ Public Class ComenziTests
         Call New Ui().Reply("Yes").Run(Sub() Ui.Tap(f.deleteBtn))
 
         Assert.Contains(DSMasa.Tables(0).Rows.Cast(Of DataRow)(), Function(r) CInt(r("msto_cod")) = 1006 AndAlso CInt(r("acome_cod")) > 0)
-        Assert.Equal(New String() {"1|Mici|3|10.5", "1|Paine de casa|1|2.5"}, Listed(f).Select(Function(x) x.Replace(",", ".")).ToArray())
+        Assert.Equal(New String() {"1|Mici|3|10.5", "1|Paine de casa|1|2.5"}, Listed(f))
     End Sub
 
     <Fact>
